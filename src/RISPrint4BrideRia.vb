@@ -7,7 +7,7 @@ Public Class RISPrint4BrideRia
     Dim Qty As Double = 0
     Dim MRP As Double = 0
 
-    Private Sub cellTotalAmount_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub cellTotalAmount_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellTotalAmount.BeforePrint
         Try
             Me.cellTotalAmount.Text = Format(Amount, Parameters("Precision").Value)
             Me.cellTotalAmount.Text = Format(Amount, "FIXED")

@@ -10,7 +10,7 @@ Public Class RISPrint4BrideRia
     Private Sub cellTotalAmount_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellTotalAmount.BeforePrint
         Try
             Me.cellTotalAmount.Text = Format(Amount, Parameters("Precision").Value)
-            Me.cellTotalAmount.Text = Format(Amount, "FIXED")
+            If Parameters("Precision").Value = "" Then Me.cellTotalAmount.Text = Format(Amount, "FIXED")
 
         Catch ex As Exception
 
@@ -22,9 +22,9 @@ Public Class RISPrint4BrideRia
     ''' </summary>
     Private Sub cellAmount_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellTotal.BeforePrint
         Try
-            ' Val reads only the leading number, so "1,200.00" adds 1 and text with no leading
-            ' digit adds 0.
-            Amount = Amount + Val(Me.cellTotal.Text)
+            ' CDbl reads the text as the current culture prints it, separators and all; text that
+            ' is no number throws, and adds nothing.
+            Amount = Amount + CDbl(Me.cellTotal.Text)
         Catch ex As Exception
 
         End Try

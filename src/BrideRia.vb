@@ -253,9 +253,7 @@ Public Class BrideRia
     ''' </summary>
     Public Function GetRow() As DevExpress.XtraReports.UI.XRTableRow
         Dim srow As New DevExpress.XtraReports.UI.XRTableRow
-        Dim sName As String = "Tahoma"
-        Dim size As Integer = 9
-        Dim font As New Font(sName, size, FontStyle.Regular)
+        Dim font As New Font("Tahoma", 9, FontStyle.Regular)
 
         Dim sCell As DevExpress.XtraReports.UI.XRTableCell
 
@@ -326,9 +324,7 @@ Public Class BrideRia
     ''' </summary>
     Public Function GetRow1() As DevExpress.XtraReports.UI.XRTableRow
         Dim srow As New DevExpress.XtraReports.UI.XRTableRow
-        Dim sName As String = "Tahoma"
-        Dim size As Integer = 9
-        Dim font As New Font(sName, size, FontStyle.Bold)
+        Dim font As New Font("Tahoma", 9, FontStyle.Bold)
 
         Dim sCell As DevExpress.XtraReports.UI.XRTableCell
 

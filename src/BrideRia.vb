@@ -107,7 +107,7 @@ Public Class BrideRia
                 Next
                 ' The Total row is appended after every tax row, so it always comes last. It only
                 ' exists when there are two or more tax rows.
-                row = GetRow1()
+                row = GetTotalRow()
                 row.Cells(0).Text = "Total"
                 row.Cells(1).Text = TotGross
                 row.Cells(2).Text = TotTaxAmount
@@ -248,7 +248,7 @@ Public Class BrideRia
     End Function
     ''' <summary>
     ''' Builds one regular-weight tax row. Column widths and row size are copied from rowSample so
-    ''' that added rows line up with the designed columns. Keep it in step with GetRow1, which
+    ''' that added rows line up with the designed columns. Keep it in step with GetTotalRow, which
     ''' differs only in font weight.
     ''' </summary>
     Public Function GetRow() As DevExpress.XtraReports.UI.XRTableRow
@@ -322,7 +322,7 @@ Public Class BrideRia
     ''' <summary>
     ''' Same layout as GetRow but in bold. It is used only for the Total row.
     ''' </summary>
-    Public Function GetRow1() As DevExpress.XtraReports.UI.XRTableRow
+    Public Function GetTotalRow() As DevExpress.XtraReports.UI.XRTableRow
         Dim srow As New DevExpress.XtraReports.UI.XRTableRow
         Dim font As New Font("Tahoma", 9, FontStyle.Bold)
 
